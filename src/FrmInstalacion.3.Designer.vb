@@ -1,0 +1,53 @@
+Partial Class FrmInstalacion
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl3_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1_4 As System.Windows.Forms.Label
+    Friend WithEvents LblRes As System.Windows.Forms.Label
+    Friend WithEvents LblValorNivel As System.Windows.Forms.Label
+    Friend WithEvents GrpOBD As System.Windows.Forms.GroupBox
+    Friend WithEvents TLPOBD As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LblTipoOBDN As System.Windows.Forms.Label
+    Friend WithEvents LblCorrectorOBDN As System.Windows.Forms.Label
+    Friend WithEvents CkBPulsosBobina As System.Windows.Forms.CheckBox
+    Friend WithEvents MTBCorrecLambda2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB3_4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTBRes As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB1_4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB2_4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CBCombustible As System.Windows.Forms.ComboBox
+    Friend WithEvents CBInyeccion As System.Windows.Forms.ComboBox
+    Friend WithEvents CBInyectores As System.Windows.Forms.ComboBox
+    Friend WithEvents CBTipoRPM As System.Windows.Forms.ComboBox
+    Friend WithEvents CBPulsos As System.Windows.Forms.ComboBox
+    Friend WithEvents CBTipoCambio As System.Windows.Forms.ComboBox
+    Friend WithEvents CBTipoNivel As System.Windows.Forms.ComboBox
+    Friend WithEvents CBTipoMAP As System.Windows.Forms.ComboBox
+    Friend WithEvents CBRpmCambio As System.Windows.Forms.ComboBox
+    Friend WithEvents CBTipoLambda As System.Windows.Forms.ComboBox
+    Friend WithEvents CBTipoOBD As System.Windows.Forms.ComboBox
+    Friend WithEvents CBCorrectorOBD As System.Windows.Forms.ComboBox
+    Friend WithEvents LblStatus As System.Windows.Forms.Label
+    Friend WithEvents CkBOpcionesCambioSecuencial As System.Windows.Forms.CheckBox
+    Friend WithEvents CkBOpcionesAdelantarSecuencia As System.Windows.Forms.CheckBox
+    Friend WithEvents LblGrpInyectoresDeNafta As System.Windows.Forms.Label
+    Friend WithEvents LblGrpOpciones As System.Windows.Forms.Label
+    Friend WithEvents LblGrpPresionDeGas As System.Windows.Forms.Label
+    Friend WithEvents LblGrpCambio As System.Windows.Forms.Label
+    Friend WithEvents LblGrpLambda As System.Windows.Forms.Label
+    Friend WithEvents LblGrpOBD As System.Windows.Forms.Label
+    Friend WithEvents CBLambda2 As System.Windows.Forms.ComboBox
+    Friend WithEvents LblLambda2 As System.Windows.Forms.Label
+    Public WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents GrpSensores As System.Windows.Forms.GroupBox
+    Friend WithEvents CkBSensoresTempGas As System.Windows.Forms.CheckBox
+    Friend WithEvents LblSensores As System.Windows.Forms.Label
+    Friend WithEvents TLPMotorPresionOpc As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TLPCambioLambdaSensOBD As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CBSalidaEV2 As System.Windows.Forms.ComboBox
+    Friend WithEvents LblSalidaEV2 As System.Windows.Forms.Label
+    Friend WithEvents GrpCorreccionTemp As System.Windows.Forms.GroupBox
+    Friend WithEvents LblCorreccionTemp As System.Windows.Forms.Label
+    Friend WithEvents TLPCorreccionTemp As System.Windows.Forms.TableLayoutPanel
+End Class

@@ -1,0 +1,63 @@
+Partial Class FrmMapa
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TLPMostrar As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LblTempRed As System.Windows.Forms.Label
+    Friend WithEvents LblTempRedN As System.Windows.Forms.Label
+    Friend WithEvents LblOx2 As System.Windows.Forms.Label
+    Friend WithEvents LblLambda2N As System.Windows.Forms.Label
+    Friend WithEvents LblMAP As System.Windows.Forms.Label
+    Friend WithEvents LblMAPN As System.Windows.Forms.Label
+    Friend WithEvents LblInyNafta As System.Windows.Forms.Label
+    Friend WithEvents LblPulsoNafta As System.Windows.Forms.Label
+    Friend WithEvents LblTempGas As System.Windows.Forms.Label
+    Friend WithEvents LblTempGasN As System.Windows.Forms.Label
+    Friend WithEvents LblOx1 As System.Windows.Forms.Label
+    Friend WithEvents LblLambda1N As System.Windows.Forms.Label
+    Friend WithEvents LblPress As System.Windows.Forms.Label
+    Friend WithEvents LblPresGasN As System.Windows.Forms.Label
+    Friend WithEvents LblInyGas As System.Windows.Forms.Label
+    Friend WithEvents LblPulsoGas As System.Windows.Forms.Label
+    Friend WithEvents LblRPM As System.Windows.Forms.Label
+    Friend WithEvents LblVueltas As System.Windows.Forms.Label
+    Friend WithEvents LblOBDNombre As System.Windows.Forms.Label
+    Friend WithEvents LblOBD As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GrBTecla As System.Windows.Forms.GroupBox
+    Friend WithEvents PBGas As System.Windows.Forms.PictureBox
+    Friend WithEvents PB4_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBNafta As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnTecla As System.Windows.Forms.Button
+    Friend WithEvents PB3_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBRes As System.Windows.Forms.PictureBox
+    Friend WithEvents PB2_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB1_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents TLPPagina As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TLPCentral As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TLPBotones As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents BtnInstalacion As System.Windows.Forms.Button
+    Friend WithEvents BtnSalir As System.Windows.Forms.Button
+    Friend WithEvents TLPMapa As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TLPAjustes As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GrpOpciones As System.Windows.Forms.GroupBox
+    Friend WithEvents GrpRalenti_Corrector As System.Windows.Forms.GroupBox
+    Friend WithEvents MTBRalentiRpm As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents GrpAlta_Sensibilidad As System.Windows.Forms.GroupBox
+    Friend WithEvents LblAltaRpmInicio As System.Windows.Forms.Label
+    Friend WithEvents MTBAltaRpmInicio As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents LblRalentiRpm As System.Windows.Forms.Label
+    Friend WithEvents LblAltaPulso As System.Windows.Forms.Label
+    Friend WithEvents MTBAltaPulso As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CkBOpcionesPerfil As System.Windows.Forms.CheckBox
+    Friend WithEvents MTBAltaRpmFin As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents LblAltaRpmFin As System.Windows.Forms.Label
+    Friend WithEvents BtnReset As System.Windows.Forms.Button
+    Friend WithEvents LblCorrectorRapidoN As System.Windows.Forms.Label
+    Friend WithEvents LblCorrectorRapido As System.Windows.Forms.Label
+    Friend WithEvents LblCorrectorLentoN As System.Windows.Forms.Label
+    Friend WithEvents LblCorrectorLento As System.Windows.Forms.Label
+    Friend WithEvents CkBOpcionesVerCorrecciones As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents MTBSensibilidadExtraPulsos As System.Windows.Forms.MaskedTextBox
+
+End Class
