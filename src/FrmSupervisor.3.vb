@@ -5,6 +5,7 @@ Partial Public Class FrmSupervisor
     ''' Defaults to False, which keeps ActualizoConfiguracion from talking to the device.
     ''' </summary>
     Dim FormSupervisorCargadoConfiguracion As Boolean
+    Private Blinking As Byte
 
     Public WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents CKB6 As System.Windows.Forms.CheckBox

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmSupervisor
     Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
     'Se puede modificar usando el Diseñador de Windows Forms.  
@@ -1131,5 +1147,121 @@ Partial Class FrmSupervisor
 
     End Sub
 
+    Friend WithEvents BtnPagina As System.Windows.Forms.Button
+    Friend WithEvents CKB7 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Lbl131 As System.Windows.Forms.Label
+    Friend WithEvents Lbl132 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40 As System.Windows.Forms.Label
+    Friend WithEvents Lbl41 As System.Windows.Forms.Label
+    Friend WithEvents Lbl42 As System.Windows.Forms.Label
+    Friend WithEvents Lbl43 As System.Windows.Forms.Label
+    Friend WithEvents Lbl44 As System.Windows.Forms.Label
+    Friend WithEvents Lbl45 As System.Windows.Forms.Label
+    Friend WithEvents Lbl46 As System.Windows.Forms.Label
+    Friend WithEvents Lbl47 As System.Windows.Forms.Label
+    Friend WithEvents Lbl48 As System.Windows.Forms.Label
+    Friend WithEvents Lbl50 As System.Windows.Forms.Label
+    Friend WithEvents Lbl51 As System.Windows.Forms.Label
+    Friend WithEvents Lbl52 As System.Windows.Forms.Label
+    Friend WithEvents Lbl53 As System.Windows.Forms.Label
+    Friend WithEvents Lbl54 As System.Windows.Forms.Label
+    Friend WithEvents Lbl55 As System.Windows.Forms.Label
+    Friend WithEvents Lbl56 As System.Windows.Forms.Label
+    Friend WithEvents Lbl57 As System.Windows.Forms.Label
+    Friend WithEvents Lbl58 As System.Windows.Forms.Label
+    Friend WithEvents Lbl59 As System.Windows.Forms.Label
+    Friend WithEvents Lbl60 As System.Windows.Forms.Label
+    Friend WithEvents Lbl62 As System.Windows.Forms.Label
+    Friend WithEvents Lbl63 As System.Windows.Forms.Label
+    Friend WithEvents Lbl64 As System.Windows.Forms.Label
+    Friend WithEvents Lbl65 As System.Windows.Forms.Label
+    Friend WithEvents Lbl66 As System.Windows.Forms.Label
+    Friend WithEvents Lbl67 As System.Windows.Forms.Label
+    Friend WithEvents Lbl68 As System.Windows.Forms.Label
+    Friend WithEvents Lbl69 As System.Windows.Forms.Label
+    Friend WithEvents Lbl70 As System.Windows.Forms.Label
+    Friend WithEvents Lbl71 As System.Windows.Forms.Label
+    Friend WithEvents Lbl72 As System.Windows.Forms.Label
+    Friend WithEvents Lbl73 As System.Windows.Forms.Label
+    Friend WithEvents Lbl74 As System.Windows.Forms.Label
+    Friend WithEvents Lbl75 As System.Windows.Forms.Label
+    Friend WithEvents Lbl76 As System.Windows.Forms.Label
+    Friend WithEvents Lbl77 As System.Windows.Forms.Label
+    Friend WithEvents Lbl78 As System.Windows.Forms.Label
+    Friend WithEvents Lbl79 As System.Windows.Forms.Label
+    Friend WithEvents Lbl80 As System.Windows.Forms.Label
+    Friend WithEvents Lbl81 As System.Windows.Forms.Label
+    Friend WithEvents Lbl82 As System.Windows.Forms.Label
+    Friend WithEvents Lbl83 As System.Windows.Forms.Label
+    Friend WithEvents Lbl84 As System.Windows.Forms.Label
+    Friend WithEvents Lbl85 As System.Windows.Forms.Label
+    Friend WithEvents Lbl86 As System.Windows.Forms.Label
+    Friend WithEvents Lbl87 As System.Windows.Forms.Label
+    Friend WithEvents Lbl88 As System.Windows.Forms.Label
+    Friend WithEvents MTB23 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB24 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB25 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB45 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB46 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB47 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB48 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB49 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB50 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB51 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB52 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB53 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB54 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB55 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB56 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB57 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB58 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB59 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB60 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB61 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB62 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB63 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB64 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB65 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB66 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB67 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB68 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB69 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB70 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB71 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB72 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB73 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB74 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB75 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB76 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB77 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB78 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB79 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB80 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB81 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB82 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB83 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB84 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB85 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB86 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB87 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MTB88 As System.Windows.Forms.MaskedTextBox
 
 End Class

@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Nova.visor
+            Me.MainForm = Global.Nova.FrmPrincipal
         End Sub
     End Class
 End Namespace

@@ -1,0 +1,3 @@
+Public Class FrmSplash
+
+End Class
