@@ -39,13 +39,15 @@ Public Class ComDriver
 
         For Each item As String In My.Computer.Ports.SerialPortNames      'Tomo de a uno el nombre del Puerto
             ' Names are cut to four characters, plus a fifth only when it is a digit: "COM12"
-            ' stays "COM12", but "COM123" becomes "COM12". NombreCom holds at most 257 names.
+            ' stays "COM12", but "COM123" becomes "COM12". A device path ("/dev/ttyUSB0") is kept
+            ' whole. NombreCom holds at most 257 names.
             NumeroDelPuerto = Mid(item, 1, 4)       'Ver si es un Puerto
             ch = Mid(item, 5, 1)                    'Leo el numero de punto i se ubica en el array
             Valor = Asc(ch)
             If Valor >= 48 And Valor <= 57 Then
                 NumeroDelPuerto = NumeroDelPuerto + ch
             End If
+            If item.StartsWith("/") Then NumeroDelPuerto = item
             NombreCom(CounterPuertos) = NumeroDelPuerto
             CounterPuertos = CounterPuertos + 1
 

@@ -448,6 +448,8 @@ Partial Public Class FrmDiagnostico
         ' The capture flag is set only after the user closes the message.
         CapturaHabilitada = True
         IndiceArray = 0
+        ' Room for every record that starts below 65535: the last starts at 65520 and ends at 65549.
+        ReDim ArrayCaptura(65549)
         ' Hiding the start button keeps a capture from restarting until FinCaptura shows it again.
         BtnInicioCapt.Visible = False
     End Sub
@@ -527,12 +529,13 @@ Partial Public Class FrmDiagnostico
             InvConfig0 = 0
 
             If (CapturaHabilitada) Then
-                Do While IndiceArray < 65535
+                ' One 30-byte record per tick, until the buffer is full.
+                If IndiceArray < 65535 Then
                     For Indice = 0 To 29
                         ArrayCaptura(IndiceArray) = .Parametros(Indice)
                         IndiceArray += 1
                     Next
-                Loop
+                End If
             End If
 
             'Actualizo las averios

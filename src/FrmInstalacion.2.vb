@@ -1,13 +1,13 @@
 Partial Public Class FrmInstalacion
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmInstalacion_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmInstalacion_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The timer is stopped before the main screen is shown again, so it no longer ticks for
         ' this closing form.
         Timer1.Stop()
         FrmPrincipal.Show()
     End Sub
-    Private Sub FrmInstalacion_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub FrmInstalacion_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim Seleccionado = FrmPrincipal.Configuracion(5)
         AnuloControles()
         CargoConfiguracion()

@@ -590,13 +590,13 @@ Partial Public Class FrmMapa
             If MTBAltaRpmFin.MaskFull Then
                 buffer = MTBAltaRpmFin.Text
                 Dim buffer8 As Byte
-                ' Entries below 4500 are replaced by 4500 along with fixed bytes. Any other entry
-                ' is split big-endian into bytes 38 and 39.
+                ' Entries below 4500 are replaced by 4500, stored as 17 and 148 (17 * 256 + 148).
+                ' Any other entry is split big-endian into bytes 38 and 39.
                 Select Case buffer
                     Case Is <= 4499
                         MTBAltaRpmFin.Text = "4500"
-                        FrmPrincipal.Configuracion(38) = 9
-                        FrmPrincipal.Configuracion(39) = 196
+                        FrmPrincipal.Configuracion(38) = 17
+                        FrmPrincipal.Configuracion(39) = 148
                     Case Else
                         buffer8 = buffer \ 256
                         FrmPrincipal.Configuracion(38) = buffer8

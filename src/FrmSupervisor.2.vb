@@ -54,6 +54,25 @@ Partial Public Class FrmSupervisor
 
 #End Region
 
+#Region "Formulario : Carga y cierre"
+
+    Private Sub FrmSupervisor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'Cargo la configuracion del equipo y la pagina 0
+        FrmPrincipal.IsOk = CargoConfiguracion()
+        ToolTips()
+        ' Set only after page 0 is filled, so loading the boxes sends nothing to the device.
+        FormSupervisorCargadoConfiguracion = True
+        BtnTecla.Select()
+    End Sub
+
+    Private Sub FrmSupervisor_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Stopping the timer first keeps its ticks from running while the form closes.
+        Timer1.Stop()
+        FrmPrincipal.Show()
+    End Sub
+
+#End Region
+
 #Region "Formulario : Temporizador Timer1, lee los datos cada 0.5 segundos."
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
@@ -746,7 +765,7 @@ Partial Public Class FrmSupervisor
         End If
 
         'Cargo en la eeprom
-        Numb = CInt(Mid(Papa.name, 4, 2))
+        Numb = CInt(Mid(Papa.name, 4, 2)) + Pagina * 88
         FrmPrincipal.Configuracion(Numb) = q
         Papa.text = q
         Lbl00.Text = Hex(q)

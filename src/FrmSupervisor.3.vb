@@ -40,9 +40,10 @@ Partial Public Class FrmSupervisor
             Hex = Hex And &HBF    'apago el bit 6 del byte actual
         End If
         ' Characters 4 and 5 of the box name give the configuration index, so "MTB05" writes
-        ' Configuracion(5). Every box that can become Papa needs its two-digit index at exactly
-        ' that position, or CInt throws on non-digits.
-        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2))
+        ' Configuracion(5) on page 0 and Configuracion(93) on page 1, where box N shows N + 88.
+        ' Every box that can become Papa needs its two-digit index at exactly that position, or
+        ' CInt throws on non-digits.
+        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2)) + Pagina * 88
         FrmPrincipal.Configuracion(DirectorioConfiguracion) = Hex
         ' The box keeps the decimal form, which is what the next handler reads back, so it must
         ' not be written in hex.
@@ -62,7 +63,7 @@ Partial Public Class FrmSupervisor
         Else
             Hex = Hex And &HDF    'apago el bit 5 del byte actual
         End If
-        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2))
+        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2)) + Pagina * 88
         FrmPrincipal.Configuracion(DirectorioConfiguracion) = Hex
         Papa.text = Hex
         Lbl00.Text = Conversion.Hex(Hex)
@@ -76,7 +77,7 @@ Partial Public Class FrmSupervisor
         Else
             Hex = Hex And &HEF    'apago el bit 4 del byte actual
         End If
-        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2))
+        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2)) + Pagina * 88
         FrmPrincipal.Configuracion(DirectorioConfiguracion) = Hex
         Papa.text = Hex
         Lbl00.Text = Conversion.Hex(Hex)
@@ -90,7 +91,7 @@ Partial Public Class FrmSupervisor
         Else
             Hex = Hex And &HF7    'apago el bit 3 del byte actual
         End If
-        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2))
+        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2)) + Pagina * 88
         FrmPrincipal.Configuracion(DirectorioConfiguracion) = Hex
         Papa.text = Hex
         Lbl00.Text = Conversion.Hex(Hex)
@@ -104,7 +105,7 @@ Partial Public Class FrmSupervisor
         Else
             Hex = Hex And &HFB    'apago el bit 2 del byte actual
         End If
-        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2))
+        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2)) + Pagina * 88
         FrmPrincipal.Configuracion(DirectorioConfiguracion) = Hex
         Papa.text = Hex
         Lbl00.Text = Conversion.Hex(Hex)
@@ -118,7 +119,7 @@ Partial Public Class FrmSupervisor
         Else
             Hex = Hex And &HFD    'apago el bit 1 del byte actual
         End If
-        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2))
+        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2)) + Pagina * 88
         FrmPrincipal.Configuracion(DirectorioConfiguracion) = Hex
         Papa.text = Hex
         Lbl00.Text = Conversion.Hex(Hex)
@@ -135,7 +136,7 @@ Partial Public Class FrmSupervisor
         Else
             Hex = Hex And &HFE    'apago el bit 0 del byte actual
         End If
-        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2))
+        Dim DirectorioConfiguracion As Byte = CInt(Mid(Papa.name, 4, 2)) + Pagina * 88
         FrmPrincipal.Configuracion(DirectorioConfiguracion) = Hex
         Papa.text = Hex
         Lbl00.Text = Conversion.Hex(Hex)

@@ -233,9 +233,10 @@ Partial Public Class FrmSupervisor
             ' After the cap x is at most 255, so this narrowing fits a Byte.
             y = x
             ' The configuration index comes from the control name: characters 4 and 5 of "MTB80"
-            ' give "80", so box MTB80 writes Configuracion(80). Renaming a box, or giving it a
-            ' one- or three-digit number, changes which byte is written.
-            Pos = Mid(Padre.name, 4, 2)
+            ' give "80", so box MTB80 writes Configuracion(80). On page 1 box N shows
+            ' Configuracion(N + 88), so 88 is added there. Renaming a box, or giving it a one- or
+            ' three-digit number, changes which byte is written.
+            Pos = CInt(Mid(Padre.name, 4, 2)) + Pagina * 88
             Dato = y
             ' The byte goes into the main configuration first. Positions 78, 79 and 80 are then
             ' also copied into their own fields on FrmPrincipal, so those copies stay equal to
