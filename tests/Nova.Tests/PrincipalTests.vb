@@ -73,13 +73,12 @@ Public Class PrincipalTests
         Using p As New Programa()
             Assert.Equal("No hay un equipo conectado o el equipo no está alimentado", p.Mensaje())
             p.Responder(True)
-            p.Esperar(Function() Programa.Forms.FrmPrincipal.Visible, "la ventana principal")
+            p.Esperar(Function() Programa.Forms.FrmPrincipal.Visible AndAlso Programa.Forms.FrmPrincipal.Configuracion(1) = 1, "los valores por defecto")
             p.Hacer(Sub()
                         Dim f = Programa.Forms.FrmPrincipal
                         Assert.Equal("Equipo no detectado", f.LblCom.Text)
                         Assert.True(f.BtnConfiguracion.Visible)
                         Assert.False(f.BtnDiagnostico.Visible)
-                        Assert.Equal(1, f.Configuracion(1))
                         Assert.Equal("Default 017", Text.Encoding.ASCII.GetString(f.Identificacion, 17, 11))
                     End Sub)
         End Using
