@@ -637,7 +637,8 @@ Partial Public Class FrmInstalacion
         ' Nothing is stored until the mask is full, so partial keystrokes have no effect on
         ' Configuracion.
         If Me.MTBPresion.MaskFull = True Then
-            Presion = Me.MTBPresion.Text
+            ' The digits without the point: Mono's Text keeps the mask's literal ("1.50").
+            Presion = Me.MTBPresion.MaskedTextProvider.ToString(False, False)
             Select Case Presion
                 Case 0 To 49
                     ' Setting Text here raises TextChanged again, this time with the in-range
