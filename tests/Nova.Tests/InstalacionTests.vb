@@ -41,15 +41,6 @@ Public Class InstalacionTests
         Return p.Ejecutar(Function() Programa.Forms.FrmPrincipal.Configuracion.ToArray())
     End Function
 
-    ''' <summary>
-    ''' Answers the message box and waits until its ShowDialog has returned: the box hides while
-    ''' its modal loop still runs the test's calls, before the code that follows it.
-    ''' </summary>
-    Private Shared Sub Responder(p As Programa, aceptar As Boolean)
-        p.Responder(aceptar)
-        p.Esperar(Function() Not Programa.Forms.FrmMsg.Modal, "el fin del mensaje")
-    End Sub
-
     <Fact>
     Public Sub Abrir_MuestraLaConfiguracion_LaMandaYAvisaAverias()
         Using e As New Equipo(memoria:=Memoria(3, 2, 14, 45, 70, 1)), p = PrincipalTests.Conectado()
@@ -156,12 +147,12 @@ Public Class InstalacionTests
             Abrir(p)
             p.Lanzar(Sub() Programa.Apretar(F.BtnReset))
             Assert.Equal("Se cargará un archivo con valores de configuración por defecto", p.Mensaje())
-            Responder(p, False)
+            p.Responder(False)
             p.Hacer(Sub() Assert.Equal(0, CInt(Programa.Forms.FrmPrincipal.Configuracion(29))))
 
             p.Lanzar(Sub() Programa.Tecla(F.BtnTecla, Keys.Z))
             p.Mensaje()
-            Responder(p, True)
+            p.Responder(True)
             Dim enElPrograma = p.Ejecutar(Function() Programa.Forms.FrmPrincipal.Configuracion.ToArray())
             Dim c = EnElEquipo(p)
             p.Hacer(Sub() Assert.Equal("Archivo de configuración: Default 017", Programa.Forms.FrmPrincipal.LblConfiguracion.Text))

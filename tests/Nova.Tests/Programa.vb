@@ -41,12 +41,20 @@ Public Class Programa
         End Get
     End Property
 
+    ''' <summary>Runs f on the program's thread and returns its result; throws once the program has ended.</summary>
     Public Function Ejecutar(Of T)(f As Func(Of T)) As T
-        Return CType(Puente.Invoke(f), T)
+        Dim r = Puente.BeginInvoke(f)
+        Do Until r.AsyncWaitHandle.WaitOne(200)
+            If Not Hilo.IsAlive Then Throw New InvalidOperationException("El programa terminó")
+        Loop
+        Return CType(Puente.EndInvoke(r), T)
     End Function
 
     Public Sub Hacer(a As Action)
-        Puente.Invoke(a)
+        Ejecutar(Function()
+                     a()
+                     Return True
+                 End Function)
     End Sub
 
     ''' <summary>Starts an action that may open a modal dialog, without waiting for it.</summary>
@@ -54,10 +62,15 @@ Public Class Programa
         Puente.BeginInvoke(a)
     End Sub
 
-    Public Sub Esperar(cond As Func(Of Boolean), que As String, Optional segundos As Integer = 60)
+    ''' <summary>Waits until cond holds; with oTermine, the program's end also ends the wait.</summary>
+    Public Sub Esperar(cond As Func(Of Boolean), que As String, Optional segundos As Integer = 60, Optional oTermine As Boolean = False)
         Dim fin = DateTime.Now.AddSeconds(segundos)
         Do
-            If Ejecutar(cond) Then Return
+            Try
+                If Ejecutar(cond) Then Return
+            Catch ex As InvalidOperationException When oTermine AndAlso Not Hilo.IsAlive
+                Return
+            End Try
             Thread.Sleep(200)
         Loop While DateTime.Now < fin
         Throw New TimeoutException("Esperando: " & que)
@@ -77,7 +90,8 @@ Public Class Programa
     ''' <summary>Answers the message box: Aceptar (Enter) or Cancelar (Esc), and waits for it to close.</summary>
     Public Sub Responder(aceptar As Boolean)
         Hacer(Sub() Tecla(Forms.FrmMsg.BtnAceptar, If(aceptar, Keys.Enter, Keys.Escape)))
-        Esperar(Function() Not Forms.FrmMsg.Visible, "que se cierre el mensaje")
+        ' Mono hides the box while its modal loop still runs: wait until ShowDialog has returned.
+        Esperar(Function() Not Forms.FrmMsg.Visible AndAlso Not Forms.FrmMsg.Modal, "que se cierre el mensaje", oTermine:=True)
     End Sub
 
     ''' <summary>Answers the open or save file dialog with a path, as a user types it and presses Open or Save.</summary>
