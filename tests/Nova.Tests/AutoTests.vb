@@ -2,27 +2,6 @@
 <Collection("Programa")>
 Public Class AutoTests
 
-    Private Const Detectado As String = "Equipo detectado en " & Equipo.Enlace
-
-    ''' <summary>A .nov file as the program writes it, with the program's default map (MapaBase from cell 2) and the given configuration.</summary>
-    Private Shared Function Nov(nombre As String, config As Func(Of Integer, Byte)) As String
-        Dim datos As New List(Of Byte)
-        Dim id(128) As Byte
-        id(2) = AscW("N")
-        For i = 0 To nombre.Length - 1
-            id(17 + i) = AscW(nombre(i))
-        Next
-        datos.AddRange(id)
-        datos.AddRange(Enumerable.Range(0, 129).Select(config))
-        datos.AddRange(Enumerable.Range(0, 257).Select(Function(i) If(i >= 2 AndAlso i <= 201, Nova.Globales.MapaBase(i - 1), CByte(0))))
-        Dim suma = datos.Sum(Function(b) CInt(b)) Mod 65536
-        datos.Add(CByte(suma Mod 256))
-        datos.Add(CByte(suma \ 256))
-        Dim ruta = Path.Combine(Path.GetTempPath(), nombre)
-        File.WriteAllBytes(ruta, datos.ToArray())
-        Return ruta
-    End Function
-
     ''' <summary>What calibration asks for: pressure over the injectors shown (22 bit 0), the newer scales (61 bit 1), a 0-1 V lambda sensor (23).</summary>
     Private Shared Function Lista(i As Integer) As Byte
         Select Case i
@@ -33,17 +12,9 @@ Public Class AutoTests
         End Select
     End Function
 
-    Private Shared Sub Tecla(p As Programa, k As Keys)
-        p.Lanzar(Sub() Programa.Tecla(Programa.Forms.FrmPrincipal.BtnConfiguracion, k))
-    End Sub
-
-    ''' <summary>Cargar (L) on the main window: the file's configuration and map go to the unit.</summary>
+    ''' <summary>Cargar (L) on the main window: the configuration and the program's default map (MapaBase from cell 2) go to the unit.</summary>
     Private Shared Sub Cargar(p As Programa, config As Func(Of Integer, Byte))
-        Dim ruta = Nov("auto.nov", config)
-        Tecla(p, Keys.L)
-        p.Mensaje()
-        p.Responder(True)
-        p.Archivo(ruta)
+        PrincipalTests.Cargar(p, PrincipalTests.Nov("auto.nov", config, Function(i) If(i >= 2 AndAlso i <= 201, Nova.Globales.MapaBase(i - 1), CByte(0))))
         p.Esperar(Function() Programa.Forms.FrmPrincipal.LblConfiguracion.Text.EndsWith("auto.nov"), "la carga")
     End Sub
 
@@ -62,7 +33,7 @@ Public Class AutoTests
 
     ''' <summary>F6 and both confirmations; the calibration starts by itself a second later.</summary>
     Private Shared Sub Abrir(p As Programa)
-        Tecla(p, Keys.F6)
+        PrincipalTests.Tecla(p, Keys.F6)
         Assert.StartsWith("Antes de iniciar", p.Mensaje())
         Assert.StartsWith("Verifique que todos", Siguiente(p))
         p.Responder(True)
@@ -84,9 +55,7 @@ Public Class AutoTests
     Private Shared Sub LeerEquipo(p As Programa)
         p.Lanzar(Sub() Programa.Tecla(Programa.Forms.FrmMapa.BtnSalir, Keys.Escape))
         p.Esperar(Function() Programa.Forms.FrmPrincipal.Visible, "la ventana principal")
-        p.Hacer(Sub() Programa.Forms.FrmPrincipal.LblCom.Text = "")
-        Tecla(p, Keys.C)
-        p.Esperar(Function() Programa.Forms.FrmPrincipal.LblCom.Text = Detectado, "la reconexión")
+        PrincipalTests.Reconectar(p)
     End Sub
 
     <Fact>

@@ -11,12 +11,12 @@ Public Class PrincipalTests
         Return p
     End Function
 
-    Private Shared Sub Tecla(p As Programa, k As Keys)
+    Friend Shared Sub Tecla(p As Programa, k As Keys)
         p.Lanzar(Sub() Programa.Tecla(Programa.Forms.FrmPrincipal.BtnConfiguracion, k))
     End Sub
 
     ''' <summary>A .nov file as the program writes it: identification, configuration and map, then the 16-bit sum, low byte first.</summary>
-    Private Shared Function Nov(nombre As String, config As Func(Of Integer, Byte), mapa As Func(Of Integer, Byte), Optional sumaErrada As Boolean = False) As String
+    Friend Shared Function Nov(nombre As String, config As Func(Of Integer, Byte), mapa As Func(Of Integer, Byte), Optional sumaErrada As Boolean = False) As String
         Dim datos As New List(Of Byte)
         Dim id(128) As Byte
         For i = 0 To nombre.Length - 1
@@ -42,7 +42,7 @@ Public Class PrincipalTests
     End Function
 
     ''' <summary>Cargar (L): the file's configuration and map go to the unit.</summary>
-    Private Shared Sub Cargar(p As Programa, ruta As String)
+    Friend Shared Sub Cargar(p As Programa, ruta As String)
         Tecla(p, Keys.L)
         Assert.Equal("Cargará en el equipo las configuraciones de un archivo.", p.Mensaje())
         p.Responder(True)
@@ -50,7 +50,7 @@ Public Class PrincipalTests
     End Sub
 
     ''' <summary>Conectar (C): scans and reads the unit again.</summary>
-    Private Shared Sub Reconectar(p As Programa)
+    Friend Shared Sub Reconectar(p As Programa)
         p.Hacer(Sub() Programa.Forms.FrmPrincipal.LblCom.Text = "")
         Tecla(p, Keys.C)
         p.Esperar(Function() Programa.Forms.FrmPrincipal.LblCom.Text = Detectado, "la reconexión")
