@@ -2,8 +2,6 @@
 <Collection("Programa")>
 Public Class InstalacionTests
 
-    Private Const Detectado As String = "Equipo detectado en " & Equipo.Enlace
-
     Private Shared ReadOnly Property F As Nova.FrmInstalacion
         Get
             Return Programa.Forms.FrmInstalacion
@@ -35,9 +33,7 @@ Public Class InstalacionTests
     ''' <summary>Salir (Esc), then Conectar (C) on the main window: the configuration the unit holds.</summary>
     Private Shared Function EnElEquipo(p As Programa) As Byte()
         p.Hacer(Sub() Programa.Tecla(F.BtnSalir, Keys.Escape))
-        p.Hacer(Sub() Programa.Forms.FrmPrincipal.LblCom.Text = "")
-        p.Lanzar(Sub() Programa.Tecla(Programa.Forms.FrmPrincipal.BtnConfiguracion, Keys.C))
-        p.Esperar(Function() Programa.Forms.FrmPrincipal.LblCom.Text = Detectado, "la reconexión")
+        PrincipalTests.Reconectar(p)
         Return p.Ejecutar(Function() Programa.Forms.FrmPrincipal.Configuracion.ToArray())
     End Function
 
