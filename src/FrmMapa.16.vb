@@ -729,7 +729,8 @@ Partial Public Class FrmMapa
 
         If FormMapaCargadoConfiguracion Then
             If MTBSensibilidadExtraPulsos.MaskFull Then
-                buffer = MTBSensibilidadExtraPulsos.Text
+                ' Read without the decimal literal, which Mono's Text still includes while TextChanged runs.
+                buffer = MTBSensibilidadExtraPulsos.MaskedTextProvider.ToString(False, False)
                 Dim buffer8 As Byte
                 Select Case buffer
                     Case Is <= 9
