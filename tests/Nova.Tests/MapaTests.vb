@@ -119,6 +119,7 @@ Public Class MapaTests
                         TeclaM()
                         Dim f = Pantalla()
                         Assert.True(f.Visible)
+                        ' Shown at once; the live state takes the label over from the first reading on.
                         Assert.Equal("Averias", f.LblStatus.Text)
                         Assert.True(f.LblStatus.Visible)
                         For n = 11 To 200
@@ -134,6 +135,7 @@ Public Class MapaTests
                         Assert.Equal("3500", f.MTBAltaRpmInicio.Text)
                         Assert.Equal("5000", f.MTBAltaRpmFin.Text)
                     End Sub)
+            ' The map goes back whole, its first ten places holding a copy of the grid's first column.
             LeoElEquipo(p)
             p.Hacer(Sub()
                         Dim f = Programa.Forms.FrmPrincipal
@@ -365,10 +367,11 @@ Public Class MapaTests
     Public Sub Instalacion_YAutoCalibracionTrasConfirmar_AbrenSusPantallas()
         Using e As New Equipo(800, Memoria(AddressOf Config, Function(i) 150)), p = PrincipalTests.Conectado()
             Abrir(p)
+            Dim mapa = p.Ejecutar(AddressOf Pantalla)
             p.Hacer(Sub() Suelta(Keys.I))
             p.Esperar(Function() Programa.Forms.FrmInstalacion.Visible, "la instalación")
             p.Hacer(Sub()
-                        Assert.False(Application.OpenForms.OfType(Of FrmMapa)().Any())
+                        Assert.True(mapa.IsDisposed)
                         Assert.False(Programa.Forms.FrmPrincipal.Visible)
                     End Sub)
             p.Hacer(AddressOf TeclaM)
@@ -379,17 +382,22 @@ Public Class MapaTests
             Contesta(p, False)
             p.Hacer(Sub() Assert.True(Pantalla().Visible))
 
+            mapa = p.Ejecutar(AddressOf Pantalla)
             p.Lanzar(Sub() Suelta(Keys.A))
             Assert.StartsWith("Se realizará una Auto Calibración.", p.Mensaje())
-            ' Accepted, the map closes and the calibration screen opens with a message of its own.
-            p.Hacer(Sub() Programa.Tecla(Programa.Forms.FrmMsg.BtnAceptar, Keys.Enter))
-            p.Esperar(Function() Programa.Forms.FrmMsg.Visible AndAlso Programa.Forms.FrmMsg.Label1.Text.StartsWith("Antes de iniciar"), "la autocalibración")
+            ' Accepted, the map closes and the calibration screen opens after two messages of its own.
+            For Each texto In {"Antes de iniciar", "Verifique que todos los accesorios"}
+                p.Hacer(Sub() Programa.Tecla(Programa.Forms.FrmMsg.BtnAceptar, Keys.Enter))
+                p.Esperar(Function() Programa.Forms.FrmMsg.Visible AndAlso Programa.Forms.FrmMsg.Modal AndAlso Programa.Forms.FrmMsg.Label1.Text.StartsWith(texto), texto)
+            Next
+            Contesta(p, True)
+            p.Esperar(Function() Programa.Forms.FrmAuto.Visible, "la autocalibración")
             p.Hacer(Sub()
-                        Assert.True(Programa.Forms.FrmAuto.Created)
-                        Assert.False(Application.OpenForms.OfType(Of FrmMapa)().Any())
+                        Assert.True(mapa.IsDisposed)
                         Assert.False(Programa.Forms.FrmPrincipal.Visible)
                     End Sub)
-            Contesta(p, False)
+            ' Left at once (Esc), the calibration returns to the map.
+            p.Hacer(Sub() Dispara(Programa.Forms.FrmAuto.BtnTecla, "OnKeyUp", New KeyEventArgs(Keys.Escape)))
             p.Esperar(Function() Pantalla().Visible, "la vuelta al mapa")
         End Using
     End Sub
@@ -398,12 +406,15 @@ Public Class MapaTests
     Public Sub Salir_CierraElMapaYMuestraLaVentanaPrincipal()
         Using e As New Equipo(800, Memoria(AddressOf Config, Function(i) 150)), p = PrincipalTests.Conectado()
             Abrir(p)
+            Dim mapa = p.Ejecutar(AddressOf Pantalla)
             p.Hacer(Sub() Suelta(Keys.Escape))
             p.Esperar(Function() Programa.Forms.FrmPrincipal.Visible, "la ventana principal")
+            p.Hacer(Sub() Assert.True(mapa.IsDisposed))
             Abrir(p)
-            p.Hacer(Sub() Programa.Apretar(Pantalla().BtnSalir))
+            mapa = p.Ejecutar(AddressOf Pantalla)
+            p.Hacer(Sub() Programa.Apretar(mapa.BtnSalir))
             p.Esperar(Function() Programa.Forms.FrmPrincipal.Visible, "la ventana principal")
-            p.Hacer(Sub() Assert.False(Application.OpenForms.OfType(Of FrmMapa)().Any()))
+            p.Hacer(Sub() Assert.True(mapa.IsDisposed))
         End Using
     End Sub
 
