@@ -88,7 +88,7 @@ Public Class PrincipalTests
     Public Sub SinEquipo_CancelarCierraElPrograma()
         Using p As New Programa()
             p.Mensaje()
-            p.Responder(False)
+            p.Hacer(Sub() Programa.Tecla(Programa.Forms.FrmMsg.BtnCancelar, Keys.Escape))
             Assert.True(p.Termino())
         End Using
     End Sub
