@@ -7,17 +7,6 @@ Public Class DiagnosticoTests
 
     Private Const AvArranque As String = "No es posible configurar Arranque en Caliente sin antes tener habilitada la opción Cambio Secuencial."
 
-    ''' <summary>A unit whose memory file holds what a test sets in it: it starts once to make the file, then again on it.</summary>
-    Private Shared Function EquipoCon(rpm As Integer, memoria As Action(Of Byte())) As Equipo
-        Dim e As New Equipo(rpm)
-        e.Apagar()
-        Dim m = File.ReadAllBytes(e.Memoria)
-        memoria(m)
-        File.WriteAllBytes(e.Memoria, m)
-        e.Encender(rpm)
-        Return e
-    End Function
-
     Private Shared Sub Averias(m As Byte())
         m(Conf + 65) = 2
         m(Conf + 66) = 3
@@ -63,7 +52,7 @@ Public Class DiagnosticoTests
                           m(Cont + 1) = &HE8 : m(Cont + 2) = &H3      ' 1000 min in gas
                           m(Cont + 17) = 200                           ' 200 min in petrol
                       End Sub
-        Using e = EquipoCon(0, memoria), p = PrincipalTests.Conectado()
+        Using e = Equipo.Con(0, memoria), p = PrincipalTests.Conectado()
             Abrir(p)
             p.Hacer(Sub()
                         Assert.Equal({AvArranque,
@@ -93,7 +82,7 @@ Public Class DiagnosticoTests
                               m(Map + i) = 150
                           Next
                       End Sub
-        Using e = EquipoCon(800, memoria), p = PrincipalTests.Conectado()
+        Using e = Equipo.Con(800, memoria), p = PrincipalTests.Conectado()
             Abrir(p)
             Tecla(p, Keys.G)
             Esperar(p, Function(f) f.LblStatus.Text = "Gas" AndAlso f.LblInyA.Text <> "0.00", "el modo gas")
@@ -160,7 +149,7 @@ Public Class DiagnosticoTests
 
     <Fact>
     Public Sub Borrar_ConElMotorParado_ElEquipoBorraSusAverias()
-        Using e = EquipoCon(0, AddressOf Averias), p = PrincipalTests.Conectado()
+        Using e = Equipo.Con(0, AddressOf Averias), p = PrincipalTests.Conectado()
             Abrir(p)
             p.Lanzar(Sub() Programa.Apretar(D.BtnBorrar))
             Esperar(p, Function(f) f.TBAverias.Text = "" AndAlso Not f.BtnBorrar.Visible, "el borrado")
@@ -172,7 +161,7 @@ Public Class DiagnosticoTests
 
     <Fact>
     Public Sub Borrar_ConElMotorEnMarcha_SeRechaza()
-        Using e = EquipoCon(800, AddressOf Averias), p = PrincipalTests.Conectado()
+        Using e = Equipo.Con(800, AddressOf Averias), p = PrincipalTests.Conectado()
             Abrir(p)
             Tecla(p, Keys.B)
             Assert.Equal("Para borrar las averías el vehículo no puede estar en marcha", p.Mensaje())

@@ -37,6 +37,21 @@ Public Class Equipo
         Thread.Sleep(500)
     End Sub
 
+    ''' <summary>A unit whose memory file holds what cambio sets in it: it starts once to make the file, then again on it.</summary>
+    Public Shared Function Con(rpm As Integer, cambio As Action(Of Byte())) As Equipo
+        Dim e As New Equipo(rpm)
+        Dim fin = DateTime.Now.AddSeconds(20)
+        Do Until File.Exists(e.Memoria) OrElse DateTime.Now > fin
+            Thread.Sleep(100)
+        Loop
+        e.Apagar()
+        Dim m = File.ReadAllBytes(e.Memoria)
+        cambio(m)
+        File.WriteAllBytes(e.Memoria, m)
+        e.Encender(rpm)
+        Return e
+    End Function
+
     ''' <summary>Power-off: what the unit was not told to write is lost.</summary>
     Public Sub Apagar()
         If Socat Is Nothing Then Return

@@ -9,19 +9,11 @@ Public Class SupervisorTests
 
     ''' <summary>A unit whose permanent memory holds Valor in its configuration (memory offsets 128-255).</summary>
     Private Shared Function UnidadConfigurada() As Equipo
-        Dim e As New Equipo()
-        Dim fin = DateTime.Now.AddSeconds(20)
-        Do Until File.Exists(e.Memoria) OrElse DateTime.Now > fin
-            Thread.Sleep(100)
-        Loop
-        e.Apagar()
-        Dim m = File.ReadAllBytes(e.Memoria)
-        For i = 1 To 128
-            m(127 + i) = Valor(i)
-        Next
-        File.WriteAllBytes(e.Memoria, m)
-        e.Encender(800)
-        Return e
+        Return Equipo.Con(800, Sub(m)
+                                   For i = 1 To 128
+                                       m(127 + i) = Valor(i)
+                                   Next
+                               End Sub)
     End Function
 
     Private Shared ReadOnly Property S As FrmSupervisor
