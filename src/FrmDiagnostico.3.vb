@@ -448,8 +448,6 @@ Partial Public Class FrmDiagnostico
         ' The capture flag is set only after the user closes the message.
         CapturaHabilitada = True
         IndiceArray = 0
-        ' Room for every record that starts below 65535: the last starts at 65520 and ends at 65549.
-        ReDim ArrayCaptura(65549)
         ' Hiding the start button keeps a capture from restarting until FinCaptura shows it again.
         BtnInicioCapt.Visible = False
     End Sub

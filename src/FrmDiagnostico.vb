@@ -78,10 +78,9 @@ Partial Public Class FrmDiagnostico
     ''' </summary>
     Dim IndiceArray As Integer              'Indice que se usa para llenar el array de captura
     ''' <summary>
-    ''' Declared with no size, so it is Nothing until it is sized with ReDim or assigned. Indexing
-    ''' it before that throws.
+    ''' Room for every record that starts below 65535: the last starts at 65520 and ends at 65549.
     ''' </summary>
-    Private ArrayCaptura() As Byte          'Array donde se cargan los datos para la captura
+    Private ArrayCaptura(65549) As Byte     'Array donde se cargan los datos para la captura
     ''' <summary>
     ''' In VB the bound 2 is the upper index, so this array has three bytes, indices 0 to 2.
     ''' </summary>

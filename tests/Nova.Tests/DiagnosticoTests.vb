@@ -214,6 +214,19 @@ Public Class DiagnosticoTests
     End Sub
 
     <Fact>
+    Public Sub FinDeCaptura_SinInicio_GuardaUnArchivoVacioYSigue()
+        Dim ruta = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".cap")
+        Using e As New Equipo(), p = PrincipalTests.Conectado()
+            Abrir(p)
+            Tecla(p, Keys.F)
+            p.Archivo(ruta)
+            p.Esperar(Function() File.Exists(ruta), "el archivo")
+            p.Hacer(Sub() Assert.True(Abierta()))
+        End Using
+        Assert.Empty(File.ReadAllBytes(ruta))
+    End Sub
+
+    <Fact>
     Public Sub Salir_CierraLaPantallaYDejaDeLeer()
         Using e As New Equipo(), p = PrincipalTests.Conectado()
             Abrir(p)
