@@ -1207,7 +1207,7 @@ Partial Class FrmDiagnostico
         Me.TLPInyectoresNafta.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.TLPInyectoresNafta.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33334!))
         Me.TLPInyectoresNafta.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33334!))
-        Me.TLPInyectoresNafta.Controls.Add(Me.LblIny4, 0, 4)
+        Me.TLPInyectoresNafta.Controls.Add(Me.LblIny4, 1, 4)
         Me.TLPInyectoresNafta.Controls.Add(Me.LblInyectoresDeNaftaInyector4N, 0, 4)
         Me.TLPInyectoresNafta.Controls.Add(Me.LblInyectoresNaftaPulsoN, 1, 0)
         Me.TLPInyectoresNafta.Controls.Add(Me.LblInyectoresDeNaftaInyectorN, 0, 0)
