@@ -427,6 +427,14 @@ Partial Public Class FrmMapa
     End Sub
 
     ''' <summary>
+    ''' Up and Down (±1 %) are input keys for BtnTecla, so the form does not take them to move the
+    ''' focus and they reach BtnTecla_KeyUp.
+    ''' </summary>
+    Private Sub BtnTecla_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles BtnTecla.PreviewKeyDown
+        If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then e.IsInputKey = True
+    End Sub
+
+    ''' <summary>
     ''' Works out the task to send from the current status code and passes Parametros(30) unchanged.
     ''' Timer1 is stopped for the call and restarted after it.
     ''' </summary>

@@ -1,5 +1,6 @@
 Imports System.Drawing
 Imports System.Reflection
+Imports System.Diagnostics
 
 ''' <summary>The map screen (FrmMapa), opened from the installation screen with M.</summary>
 <Collection("Programa")>
@@ -221,6 +222,26 @@ Public Class MapaTests
                             Assert.Equal(esperado(n), CInt(Programa.Forms.FrmPrincipal.Mapa(n)))
                         Next
                     End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Arriba_DelTeclado_SubeUnoPorCientoYElEquipoLoRecibe()
+        Using e As New Equipo(800, Memoria(AddressOf Config, Function(i) 150)), p = PrincipalTests.Conectado()
+            Abrir(p)
+            ' The screen takes the keyboard, its focus on BtnTecla where the screen puts it, and Up goes
+            ' through the form's own key processing as the keyboard sends it.
+            Process.Start("xdotool", "windowfocus --sync " & p.Ejecutar(Function() Pantalla().Handle).ToInt64()).WaitForExit()
+            p.Esperar(Function() Form.ActiveForm Is Pantalla(), "el teclado")
+            p.Hacer(Sub()
+                        Clic(Celda(95))
+                        Pantalla().BtnTecla.Focus()
+                        SendKeys.Send("{UP}")
+                    End Sub)
+            p.Esperar(Function() Celda(95).Text = "152", "el 1 % de 150", 10)
+            p.Hacer(Sub() Suelta(Keys.Enter))
+            LeoElEquipo(p)
+            p.Hacer(Sub() Assert.Equal(152, CInt(Programa.Forms.FrmPrincipal.Mapa(95))))
         End Using
     End Sub
 
