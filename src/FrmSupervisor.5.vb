@@ -252,7 +252,9 @@ Partial Public Class FrmSupervisor
             End If
 
             ' The bit view is refreshed from the stored byte rather than the typed text, so it
-            ' shows the capped value.
+            ' shows the capped value. The typed box becomes the current one first, so the bit
+            ' checkboxes write into it and not into the box clicked last.
+            Papa = Padre
             TestBits(Dato, Padre)
             ' Focus moves to BtnTecla, so the edited box is left once its value has been taken.
             BtnTecla.Select()

@@ -135,6 +135,23 @@ Public Class SupervisorTests
     End Sub
 
     <Fact>
+    Public Sub Editar_TrasClicEnOtraCaja_SoloCambiaLaCajaEscrita()
+        Using e = UnidadConfigurada(), p = PrincipalTests.Conectado()
+            Abrir(p)
+            ' Box 10 is clicked, then the keyboard moves on to box 11 (Tab) and a value is typed there.
+            p.Lanzar(Sub()
+                         Programa.Apretar(Caja(10))
+                         Caja(11).Text = "99"
+                         Programa.Tecla(Caja(11), Keys.Enter)
+                     End Sub)
+            p.Esperar(Function() S.Lbl00.Text = "63" AndAlso Programa.Forms.FrmPrincipal.Configuracion(11) = 99, "el byte 11")
+            Releer(p)
+            AssertCaja(p, 10, Valor(10))
+            AssertCaja(p, 11, 99)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Editar_UnValorMayorQue255_GuardaYMuestra255()
         Using e = UnidadConfigurada(), p = PrincipalTests.Conectado()
             Abrir(p)
