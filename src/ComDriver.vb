@@ -95,7 +95,7 @@ Public Class ComDriver
                         Next
 
 
-                        Resultado = String.Compare(Recibido, 0, Chr(&H10) + Chr(&H6), 0, 2)             'Comparo para sacar el DLE + ACK
+                        Resultado = String.CompareOrdinal(Recibido, 0, Chr(&H10) + Chr(&H6), 0, 2)             'Comparo para sacar el DLE + ACK
                         If Resultado = 0 Then
                             TryCounter = 0
                             Return NombreCom(y)                     'El Puerto de Adquisición
@@ -170,7 +170,7 @@ Public Class ComDriver
             Next
 
 
-            Resultado = String.Compare(Recibido, 0, Chr(&H10) + Chr(&H4), 0, 2)             'Comparo para sacar el DLE + EOT
+            Resultado = String.CompareOrdinal(Recibido, 0, Chr(&H10) + Chr(&H4), 0, 2)             'Comparo para sacar el DLE + EOT
             FrmMsg.Close()
             If Resultado = 0 Then
                 Return True
@@ -277,9 +277,10 @@ Public Class ComDriver
 
         IsOk = False
         Try
-            ' The payload has TamanoDatos + 1 slots, with the command letter in slot 0. A letter
-            ' not listed above leaves TamanoDatos at 0 and sends the letter alone.
-            ReDim DatosAEnviar(TamanoDatos)
+            ' The payload has TamanoDatos slots plus one per character of Mensaje, with the command
+            ' letter in slot 0. A letter not listed above leaves TamanoDatos at 0 and sends the
+            ' letter alone.
+            ReDim DatosAEnviar(TamanoDatos + Len(Mensaje) - 1)
             TotalChars = 0
             Dim FactorSuma As Int32 = 0
             Dim CheckHigh As Byte = 0
@@ -338,12 +339,12 @@ Public Class ComDriver
             TamDatos = TamDatos + TamanoDatos
 
             ' The checksum covers the command letter plus TamanoDatos data bytes, indices 0 to
-            ' TamDatos, before stuffing. Each time the sum passes 65536 it drops by 65536. A sum
+            ' TamDatos, before stuffing. Each time the sum reaches 65536 it drops by 65536. A sum
             ' of 4660 yields CheckHigh 0x12 and CheckLow 0x34.
             FactorSuma = 0
             For TotalChars = 0 To TamDatos
                 FactorSuma = FactorSuma + DatosAEnviar(TotalChars)
-                If FactorSuma > 65536 Then FactorSuma = FactorSuma - 65536
+                If FactorSuma >= 65536 Then FactorSuma = FactorSuma - 65536
             Next
             CheckHigh = Int(FactorSuma / 256)
             CheckLow = FactorSuma - (CheckHigh * 256)
@@ -488,7 +489,7 @@ Public Class ComDriver
                                                 ' sum as the sender, command letter included. A sum
                                                 ' of 300 gives Checksum1 = 1 and Checksum2 = 44.
                                                 Valor = Valor + Buff(i)
-                                                If Valor > 65536 Then Valor = Valor - 65536
+                                                If Valor >= 65536 Then Valor = Valor - 65536
                                             Next
                                             Checksum1 = Int(Valor / 256)
                                             Checksum2 = Valor - (Checksum1 * 256)
@@ -519,6 +520,7 @@ Public Class ComDriver
                     End If
 
                 End If
+                Buff(0) = 0
                 Return Buff
             End While
         Catch
