@@ -37,7 +37,7 @@ Public Class CustomControl1
         MyBase.OnPaint(e)
 
         e.Graphics.DrawEllipse(myPen, myRectangle)                  'Grafica el Círculo
-        e.Graphics.Dispose()
+        myPen.Dispose()
 
     End Sub
 
