@@ -484,10 +484,10 @@ Public Class FrmAuto
                         LblStatus.Text = "Esperando rpm..."
                     Else
                         PBNafta.Visible = True
+                        LblStatus.ForeColor = Color.Red
+                        LblStatus.Text = "Nafta"
                     End If
                     PBGas.Visible = False
-                    LblStatus.ForeColor = Color.Red
-                    LblStatus.Text = "Nafta"
                 Case 2
                     If LblRPM.Text = "0" Then
                         PBNafta.Visible = False
@@ -1773,6 +1773,7 @@ Public Class FrmAuto
             Tamaño = PnlBaseTiempo.Size
             PnlTiempo.Size = Tamaño
             ContadorOK = 0
+            ContadorPres = 0
         End If
         ' ContadorFail is reset only by ArrancoPaso3, so this 900-tick limit (225 s) covers all
         ' four rounds together.
@@ -1839,7 +1840,7 @@ Public Class FrmAuto
                 For Buff = 1 To ContadorPres
                     DoubleAux2 += PresPr(Buff)
                 Next
-                ' ContadorPres is reset only here, not when ContadorOK restarts after a bad tick.
+                ' ContadorPres is reset here and whenever ContadorOK restarts after a bad tick.
                 DoubleAux2 /= ContadorPres
                 ContadorPres = 0
                 If DoubleAux2 < 1 Then DoubleAux2 = 1
@@ -2126,8 +2127,8 @@ Public Class FrmAuto
             Modo = FrmPrincipal.Parametros(10)          'Leo la tecla
             Modo = Modo And CInt(&H1F)
             If Modo = 6 Then
-                PresPr(ContadorOK) = FrmPrincipal.Parametros(5)     'Proceso la solicitud de la inyeccion
                 ContadorPres += 1
+                PresPr(ContadorPres) = FrmPrincipal.Parametros(5)     'Proceso la solicitud de la inyeccion
             End If
             Tamaño = PnlTiempo.Size
             Tamaño.Width = (PnlBaseTiempo.Size.Width - (ContadorOK * PnlBaseTiempo.Size.Width / 100))
@@ -2138,6 +2139,7 @@ Public Class FrmAuto
             Tamaño = PnlBaseTiempo.Size
             PnlTiempo.Size = Tamaño
             ContadorOK = 0
+            ContadorPres = 0
         End If
         If ContadorFail > 60 * 25 Then
             'mensaje, tiempo superado
@@ -2232,7 +2234,11 @@ Public Class FrmAuto
             For Buff = 1 To (ContadorPres)
                 DoubleAux += PresPr(Buff)
             Next
-            DoubleAux /= ContadorPres
+            If ContadorPres > 0 Then
+                DoubleAux /= ContadorPres
+            Else
+                DoubleAux = FrmPrincipal.Configuracion(12)
+            End If
             ContadorPres = 0
             If DoubleAux < 1 Then DoubleAux = 1
             LblDescripcionPaso.Text = Format(NuevoTiny, "fixed")

@@ -115,7 +115,7 @@ Public Class AutoTests
                         Assert.Equal("Paso 1", f.LblGrpPasos.Text)
                         Assert.Equal(f.PnlBaseTiempo.Width, f.PnlTiempo.Width)
                         Assert.Equal("0", f.LblRPM.Text)
-                        Assert.Equal("Nafta", f.LblStatus.Text)
+                        Assert.Equal("Esperando rpm...", f.LblStatus.Text)
                     End Sub)
         End Using
     End Sub
