@@ -344,10 +344,10 @@ Partial Public Class FrmDiagnostico
                         LblStatus.Text = "Esperando rpm..."
                     Else
                         PBNafta.Visible = True
+                        LblStatus.ForeColor = Drawing.Color.Red
+                        LblStatus.Text = "Nafta"
                     End If
                     PBGas.Visible = False
-                    LblStatus.ForeColor = Drawing.Color.Red
-                    LblStatus.Text = "Nafta"
                 Case 2
                     If LblRPM.Text = "0" Then
                         PBNafta.Visible = False
@@ -583,9 +583,10 @@ Partial Public Class FrmDiagnostico
                 Dim I As Integer
                 TBTiempoAGas.Text = ""
                 TBTiempoANafta.Text = ""
+                Try
                 Dim H(32) As Byte
-                ' Reloj must hold at least 33 bytes, because this loop reads index 32 and no Try
-                ' guards it.
+                ' Reloj must hold at least 33 bytes, because this loop reads index 32; a shorter
+                ' reply is caught below.
                 For I = 0 To 32
                     H(I) = FrmPrincipal.Reloj(I)
                 Next
@@ -607,7 +608,7 @@ Partial Public Class FrmDiagnostico
                 ' Petrol uses bytes 17 to 31 with weights 256*(I-16). Bytes 16 and 32 belong to
                 ' neither total.
                 For I = 18 To 31
-                    valor_long += FrmPrincipal.Reloj(I) * (256 * (I - 16))
+                    valor_long += FrmPrincipal.Reloj(I) * (256 * (I - 17))
                 Next
                 TBTiempoANafta.Text = (valor_long Mod 60)
                 If (valor_long Mod 60) < 10 Then
@@ -616,6 +617,9 @@ Partial Public Class FrmDiagnostico
                 TBTiempoANafta.Text = (":") & TBTiempoANafta.Text
                 valor_long = valor_long \ 60
                 TBTiempoANafta.Text = valor_long & TBTiempoANafta.Text
+                Catch ex As Exception
+                    .IsOk = False
+                End Try
 
             End If
         End With
@@ -894,17 +898,17 @@ Partial Public Class FrmDiagnostico
         PnlBaseTempGas.Visible = False
     End Sub
 
+    Private TTLblPresGasN As New ToolTip
+
     Private Sub MostrarPresionInyectores()
-        Dim Tip As New ToolTip
         LblPresGasN.Text = ("Pres. Iny. [bar]")
-        Tip.SetToolTip(LblPresGasN, "Presión en los Inyectores," & vbNewLine & _
+        TTLblPresGasN.SetToolTip(LblPresGasN, "Presión en los Inyectores," & vbNewLine & _
                 "expresada en Bar relativos.")
     End Sub
 
     Private Sub MostrarPresionReductor()
-        Dim Tip As New ToolTip
         LblPresGasN.Text = ("Pres. Red. [bar]")
-        Tip.SetToolTip(LblPresGasN, "Presión en el reductor de presión," & vbNewLine & _
+        TTLblPresGasN.SetToolTip(LblPresGasN, "Presión en el reductor de presión," & vbNewLine & _
                 "expresada en Bar relativos.")
     End Sub
 End Class
