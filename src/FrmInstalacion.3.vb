@@ -150,7 +150,7 @@ Partial Public Class FrmInstalacion
                                     "y luego pulse los botones + o -" & vbNewLine & _
                                     "Si no desea corregir, coloque los valores en 0")
         toolTip55.ShowAlways = True
-        toolTip56.SetToolTip(BtnCTR50, "Haga clic sobre el botón correspondiente a" & vbNewLine & _
+        toolTip56.SetToolTip(BtnCTG50, "Haga clic sobre el botón correspondiente a" & vbNewLine & _
                                     "la temperatura sobre la que se desea corregir" & vbNewLine & _
                                     "y luego pulse los botones + o -" & vbNewLine & _
                                     "Si no desea corregir, coloque los valores en 0")
