@@ -153,10 +153,10 @@ Partial Public Class FrmInstalacion
                 Select Case valor
                     Case 1 To 2
                         Me.CBTipoRPM.SelectedIndex = valor - 1
+                        Me.CBTipoRPM.BackColor = System.Drawing.Color.Black
                     Case Else
                         Me.CBTipoRPM.BackColor = System.Drawing.Color.Red
                 End Select
-                Me.CBTipoRPM.BackColor = System.Drawing.Color.Black
             Catch ex As Exception
                 Me.CBTipoRPM.BackColor = Color.Red
             End Try
