@@ -200,7 +200,6 @@ Partial Public Class FrmInstalacion
     Private Sub CkBPulsosBobina_CheckedChanged(sender As Object, e As EventArgs) Handles CkBPulsosBobina.CheckedChanged
         Dim Aux As Byte
         Aux = FrmPrincipal.Configuracion(5)
-        CkBPulsosBobina.CheckState = CheckState.Checked
         If (CkBPulsosBobina.CheckState = CheckState.Checked) Then
             ' Checked clears bit 7 of Configuracion(5) and unchecked sets it. The low nibble with
             ' the RPM signal type is left untouched.

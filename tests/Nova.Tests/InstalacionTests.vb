@@ -106,9 +106,10 @@ Public Class InstalacionTests
                         F.CkBEVConAntelacion.Checked = True
                         F.CkBOpcionesCambioSecuencial.Checked = True
                         F.CkBSensoresTempGas.Checked = True
+                        F.CkBPulsosBobina.Checked = False
                     End Sub)
             Dim c = EnElEquipo(p)
-            Dim esperado = {3, 2, 53, 88, 55, 11, 62, 26, 63, 13, 85, 2, 86, 138, 5, &H42, 4, 2, 16, 0, 22, 2, 84, 0,
+            Dim esperado = {3, 2, 53, 88, 55, 11, 62, 26, 63, 13, 85, 2, 86, 138, 5, &HC2, 4, 2, 16, 0, 22, 2, 84, 0,
                             23, 2, 25, 3, 26, 3, 11, 8, 12, 90, 13, 48, 14, 45, 29, &H4F, 15, 0, 61, 1}
             For i = 0 To esperado.Length - 1 Step 2
                 Assert.Equal("byte " & esperado(i) & " = " & esperado(i + 1), "byte " & esperado(i) & " = " & c(esperado(i)))
