@@ -169,24 +169,24 @@ Partial Public Class FrmInstalacion
         Me.BtnCTRMenos.Visible = False
     End Sub
 
+    Private TTLblPresGasN As New ToolTip
+
     ''' <summary>
     ''' MostrarPresionReductor writes the same label, so whichever of the two runs last sets the
     ''' text.
     ''' </summary>
     Private Sub MostrarPresionInyectores()
-        Dim TTP As New ToolTip
         Me.LblPresGasN.Text = "Pres. Iny. [bar]"
         ' CrLf splits the tip over two lines.
-        TTP.SetToolTip(Me.LblPresGasN, "Presión en los Inyectores," & ControlChars.CrLf & "expresada en Bar relativos.")
+        Me.TTLblPresGasN.SetToolTip(Me.LblPresGasN, "Presión en los Inyectores," & ControlChars.CrLf & "expresada en Bar relativos.")
     End Sub
 
     ''' <summary>
     ''' Counterpart of MostrarPresionInyectores, writing to the same LblPresGasN.
     ''' </summary>
     Private Sub MostrarPresionReductor()
-        Dim TTP As New ToolTip
         Me.LblPresGasN.Text = "Pres. Red. [bar]"
-        TTP.SetToolTip(Me.LblPresGasN, "Presión en el reductor de presión," & ControlChars.CrLf & "expresada en Bar relativos.")
+        Me.TTLblPresGasN.SetToolTip(Me.LblPresGasN, "Presión en el reductor de presión," & ControlChars.CrLf & "expresada en Bar relativos.")
     End Sub
 
     ''' <summary>
