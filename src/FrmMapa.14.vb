@@ -115,8 +115,8 @@ Partial Public Class FrmMapa
         For Each ElemMapa In Seleccion
             ElemMapa.BackColor = Color.Black
             ' Late-bound on Object, so the cell only needs Text and BackColor members. Empty or
-            ' non-numeric text throws here, leaving this and later cells uncleared and the map
-            ' unsent.
+            ' non-numeric text counts as 0, as after Delete, and so is clamped to 100.
+            If Not IsNumeric(ElemMapa.text) Then ElemMapa.text = "0"
             Val = CInt(ElemMapa.text)
             ' Clamps to 100–255, so 300 becomes 255 and 80 becomes 100. Text is rewritten only
             ' when the value changed.

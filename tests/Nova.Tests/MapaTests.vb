@@ -260,6 +260,12 @@ Public Class MapaTests
                         Assert.Equal("255", Celda(58).Text)
                         Assert.Equal(100, Programa.Forms.FrmPrincipal.Mapa(57))
                         Assert.Equal(255, Programa.Forms.FrmPrincipal.Mapa(58))
+                        ' A cell emptied by hand counts as 0.
+                        Clic(Celda(59))
+                        Celda(59).Text = ""
+                        Suelta(Keys.Enter)
+                        Assert.Equal("100", Celda(59).Text)
+                        Assert.Equal(100, Programa.Forms.FrmPrincipal.Mapa(59))
                     End Sub)
         End Using
     End Sub
