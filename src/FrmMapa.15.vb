@@ -322,10 +322,10 @@ Partial Public Class FrmMapa
                         LblStatus.Text = "Esperando rpm..."
                     Else
                         PBNafta.Visible = True
+                        LblStatus.ForeColor = Color.Red
+                        LblStatus.Text = "Nafta"
                     End If
                     PBGas.Visible = False
-                    LblStatus.ForeColor = Color.Red
-                    LblStatus.Text = "Nafta"
                 Case 2
                     If LblRPM.Text = "0" Then
                         PBNafta.Visible = False
