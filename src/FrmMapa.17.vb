@@ -37,16 +37,16 @@ Partial Public Class FrmMapa
         End With
     End Sub
 
+    Private TTLblPresGasN As New ToolTip
+
     Private Sub MostrarPresionInyectores()
-        Dim TT As New ToolTip
         LblPresGasN.Text = "Pres. Iny. [bar]"
-        TT.SetToolTip(LblPresGasN, "Presión en los Inyectores," & ControlChars.NewLine & "expresada en Bar relativos.")
+        TTLblPresGasN.SetToolTip(LblPresGasN, "Presión en los Inyectores," & ControlChars.NewLine & "expresada en Bar relativos.")
     End Sub
 
     Private Sub MostrarPresionReductor()
-        Dim TT As New ToolTip
         LblPresGasN.Text = "Pres. Red. [bar]"
-        TT.SetToolTip(LblPresGasN, "Presión en el reductor de presión," & ControlChars.NewLine & "expresada en Bar relativos.")
+        TTLblPresGasN.SetToolTip(LblPresGasN, "Presión en el reductor de presión," & ControlChars.NewLine & "expresada en Bar relativos.")
     End Sub
 
     ''' <summary>
@@ -115,7 +115,7 @@ Partial Public Class FrmMapa
                             ' written. The bytes written after it are the ones that remain.
                             MTBSensibilidadIgnorarPorDebajo.Text = "0600"
                             .Configuracion(47) = 2
-                            .Configuracion(48) = 90
+                            .Configuracion(48) = 88
                         Case 600 To 999
                             ' Splits the value into high and low bytes: 750 gives 2 and 238, since
                             ' 2 * 256 + 238 = 750.
@@ -124,7 +124,7 @@ Partial Public Class FrmMapa
                         Case 6000 To 65535
                             MTBSensibilidadIgnorarPorDebajo.Text = "6000"
                             .Configuracion(47) = 23
-                            .Configuracion(48) = 135
+                            .Configuracion(48) = 112
                         Case Else
                             .Configuracion(47) = CByte(Sensibilidad \ 256)
                             .Configuracion(48) = CByte(Sensibilidad Mod 256)

@@ -360,6 +360,22 @@ Public Class MapaTests
     End Sub
 
     <Fact>
+    Public Sub IgnorarPorDebajo_De600_GuardaLos600QueMuestra()
+        Using e As New Equipo(800, Memoria(AddressOf Config, Function(i) 150)), p = PrincipalTests.Conectado()
+            Abrir(p)
+            p.Hacer(Sub()
+                        Pantalla().MTBSensibilidadIgnorarPorDebajo.Text = "0500"
+                        Assert.Equal("0600", Pantalla().MTBSensibilidadIgnorarPorDebajo.Text)
+                    End Sub)
+            LeoElEquipo(p)
+            p.Hacer(Sub()
+                        Dim c = Programa.Forms.FrmPrincipal.Configuracion
+                        Assert.Equal(600, c(47) * 256 + c(48))
+                    End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub VerPresionIny_SinIndicacionDirecta_AvisaYNoSeActiva()
         Using e As New Equipo(800, Memoria(Function(i) If(i = 61, CByte(0), Config(i)), Function(i) 150)), p = PrincipalTests.Conectado()
             Abrir(p)
