@@ -335,7 +335,7 @@ Partial Public Class FrmMapa
         'ToolTips para el CeckBoxde los Niveles de correcciones.
         Dim TTCkbSelecNivelCorrecciones As New ToolTip()
 
-        TTCkbSelecNivelCorrecciones.SetToolTip(Me.CkBOpcionesVerCorrecciones, "Permite Ver / Ocultar" & ControlChars.CrLf & "el panel indicador de las sondas lambda.")
+        TTCkbSelecNivelCorrecciones.SetToolTip(Me.CkBOpcionesVerCorrecciones, "Permite Ver / Ocultar" & ControlChars.CrLf & "el panel indicador de los niveles de corrección.")
         TTCkbSelecNivelCorrecciones.ShowAlways = True
 
         'ToolTips para el sector de Ralentí.
