@@ -758,6 +758,10 @@ Partial Public Class FrmPrincipal
                         Next
                         BufferAuxiliar(128) = Identificacion(128)
 
+                        Dim IdentificacionPrevia() As Byte = CType(Identificacion.Clone(), Byte())
+                        Dim ConfiguracionPrevia() As Byte = CType(Configuracion.Clone(), Byte())
+                        Dim MapaPrevio() As Byte = CType(Mapa.Clone(), Byte())
+                        Dim ChecksumValido As Boolean = False
                         For i = 0 To 128
                             Identificacion(i) = ArchivoNOV.ReadByte
                         Next
@@ -771,19 +775,19 @@ Partial Public Class FrmPrincipal
                         ChkS16 = 0
                         For i = 0 To 128
                             ChkS16 += Identificacion(i)
-                            If ChkS16 > 65536 Then
+                            If ChkS16 >= 65536 Then
                                 ChkS16 -= 65536
                             End If
                         Next
                         For i = 0 To 128
                             ChkS16 += Configuracion(i)
-                            If ChkS16 > 65536 Then
+                            If ChkS16 >= 65536 Then
                                 ChkS16 -= 65536
                             End If
                         Next
                         For i = 0 To 256
                             ChkS16 += Mapa(i)
-                            If ChkS16 > 65536 Then
+                            If ChkS16 >= 65536 Then
                                 ChkS16 -= 65536
                             End If
                         Next
@@ -799,22 +803,29 @@ Partial Public Class FrmPrincipal
                             FrmMsg.ShowDialog()
                         Else
 
+                            ChecksumValido = True
                             For i = 0 To 16
                                 Identificacion(i) = BufferAuxiliar(i)
                             Next
                             Identificacion(128) = BufferAuxiliar(128) 'Version de Firmware
 
 
-                            IsOk = ActualizoCambios()
+                            IsOk = ActualizoCambios() OrElse Not Conectado
 
                         End If
-                        AtenuacionFina = Configuracion(78)
-                        AtenuacionNormal = Configuracion(80)
-                        RelacionTinyOxByte = Configuracion(79)
+                        If ChecksumValido Then
+                            AtenuacionFina = Configuracion(78)
+                            AtenuacionNormal = Configuracion(80)
+                            RelacionTinyOxByte = Configuracion(79)
 
-                        For i = 65 To 80 Step 1
-                            Configuracion(i) = 0
-                        Next i
+                            For i = 65 To 80 Step 1
+                                Configuracion(i) = 0
+                            Next i
+                        Else
+                            Array.Copy(IdentificacionPrevia, Identificacion, Identificacion.Length)
+                            Array.Copy(ConfiguracionPrevia, Configuracion, Configuracion.Length)
+                            Array.Copy(MapaPrevio, Mapa, Mapa.Length)
+                        End If
                     End If
                 Else
                     Mensaje = "No es posible abrir el archivo. El nombre es demasiado largo."
@@ -861,17 +872,19 @@ Partial Public Class FrmPrincipal
             'Grabo en la memoria ROM del LPC111
             IsOk = ComA.CierroComunicacion()
 
-            For i = 0 To Identificacion.Length - 1
-                IdentificacionAux(i) = Identificacion(i)
-            Next
+            If IsOk Then
+                For i = 0 To Identificacion.Length - 1
+                    IdentificacionAux(i) = Identificacion(i)
+                Next
 
-            For i = 0 To Configuracion.Length - 1
-                ConfiguracionAux(i) = Configuracion(i)
-            Next
+                For i = 0 To Configuracion.Length - 1
+                    ConfiguracionAux(i) = Configuracion(i)
+                Next
 
-            For i = 0 To Mapa.Length - 1
-                MapaAux(i) = Mapa(i)
-            Next
+                For i = 0 To Mapa.Length - 1
+                    MapaAux(i) = Mapa(i)
+                Next
+            End If
 
             If Not IsOk Then
                 Mensaje = "Error al grabar"
@@ -915,7 +928,7 @@ Partial Public Class FrmPrincipal
                 NombreArchivo = Path.GetFileName(ToFile)
                 LblConfiguracion.Text = "Archivo de configuración: " & NombreArchivo
 
-                For BufferAuxiliar = 17 To 16 + Len(NombreArchivo) ' Cargo el nombre del archivo
+                For BufferAuxiliar = 17 To 16 + Math.Min(Len(NombreArchivo), 110) ' Cargo el nombre del archivo
                     Identificacion(BufferAuxiliar) = Asc(Mid(NombreArchivo, BufferAuxiliar - 16, 1))
                 Next
                 Identificacion(BufferAuxiliar) = 0
@@ -928,19 +941,19 @@ Partial Public Class FrmPrincipal
                     ChkS16 = 0
                     For BufferAuxiliar = 0 To 128
                         ChkS16 += Identificacion(BufferAuxiliar)
-                        If ChkS16 > 65536 Then
+                        If ChkS16 >= 65536 Then
                             ChkS16 -= 65536
                         End If
                     Next
                     For BufferAuxiliar = 0 To 128
                         ChkS16 += Configuracion(BufferAuxiliar)
-                        If ChkS16 > 65536 Then
+                        If ChkS16 >= 65536 Then
                             ChkS16 -= 65536
                         End If
                     Next
                     For BufferAuxiliar = 0 To 256
                         ChkS16 += Mapa(BufferAuxiliar)
-                        If ChkS16 > 65536 Then
+                        If ChkS16 >= 65536 Then
                             ChkS16 -= 65536
                         End If
                     Next

@@ -85,6 +85,18 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
+    Public Sub SinEquipo_Cargar_TomaElArchivoSinAvisarError()
+        Using p As New Programa()
+            p.Mensaje()
+            p.Responder(True)
+            p.Esperar(Function() Programa.Forms.FrmPrincipal.Visible AndAlso Programa.Forms.FrmPrincipal.Configuracion(1) = 1, "los valores por defecto")
+            Cargar(p, Nov("sinequipo.nov", AddressOf Config, AddressOf Mapa))
+            p.Esperar(Function() Programa.Forms.FrmPrincipal.Configuracion(1) = Config(1), "la carga")
+            p.Hacer(Sub() Assert.False(Programa.Forms.FrmMsg.Visible OrElse Programa.Forms.FrmMsg.Modal))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SinEquipo_CancelarCierraElPrograma()
         Using p As New Programa()
             p.Mensaje()
@@ -148,6 +160,7 @@ Public Class PrincipalTests
             Cargar(p, Nov("errado.nov", AddressOf Config, AddressOf Mapa, sumaErrada:=True))
             Assert.Equal("No es posible abrir el archivo. Error de checksum. Archivo no válido.", p.Mensaje())
             p.Responder(True)
+            AssertUnidadTiene(p, Function(i) 0, Function(i) 0)
             Reconectar(p)
             AssertUnidadTiene(p, Function(i) 0, Function(i) 0)
 
