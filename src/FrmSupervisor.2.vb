@@ -34,7 +34,6 @@ Partial Public Class FrmSupervisor
                 Return .IsOk
             End Try
             CargoPagina0()
-            .IsOk = True
             Return .IsOk
         End With
 
@@ -450,10 +449,10 @@ Partial Public Class FrmSupervisor
                         LblStatus.Text = "Esperando rpm..."
                     Else
                         PBNafta.Visible = True
+                        LblStatus.ForeColor = Color.Red
+                        LblStatus.Text = "Nafta"
                     End If
                     PBGas.Visible = False
-                    LblStatus.ForeColor = Color.Red
-                    LblStatus.Text = "Nafta"
                 Case &H2                               'Retraso
                     If LblRPM.Text = "0" Then
                         PBNafta.Visible = False
@@ -688,13 +687,25 @@ Partial Public Class FrmSupervisor
         ' Remember which box was clicked, so the bit checkboxes write back to it.
         Papa = sender
         ' The box text must be a decimal number from 0 to 255. Anything else makes the conversion
-        ' to Byte throw, and nothing here catches it.
-        q = sender.Text                             'El byte a desglosar
+        ' to Byte throw, and the click is then ignored.
+        Try
+            q = sender.Text                             'El byte a desglosar
+        Catch ex As Exception
+            Exit Sub
+        End Try
         Call TestBits(q, Papa)
 
     End Sub
 
-    Private Sub TestBits(ByVal q As Byte, ByVal sender As Object)
+    Private Sub TestBits(ByVal Valor As Object, ByVal sender As Object)
+        Dim q As Byte
+        ' Boxes 05 onward hand in their text. Text that is not a number from 0 to 255 makes the
+        ' conversion to Byte throw, and the click is then ignored.
+        Try
+            q = Valor
+        Catch ex As Exception
+            Exit Sub
+        End Try
         ' Bit 7 goes to CKB7 and bit 0 to CKB0. Example: 165 = &HA5 checks CKB7, CKB5, CKB2 and
         ' CKB0, and Lbl00 shows "A5".
         If (q And &B10000000) Then CKB7.CheckState = CheckState.Checked Else CKB7.CheckState = CheckState.Unchecked
@@ -715,7 +726,11 @@ Partial Public Class FrmSupervisor
     Private Sub MTB02_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MTB02.MouseDown
         Dim q As Byte
         Papa = sender
-        q = sender.Text                             'El byte a desglosar
+        Try
+            q = sender.Text                             'El byte a desglosar
+        Catch ex As Exception
+            Exit Sub
+        End Try
         Call TestBits(q, Papa)
 
     End Sub
@@ -727,7 +742,11 @@ Partial Public Class FrmSupervisor
     Private Sub MTB03_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MTB03.MouseDown
         Dim q As Byte
         Papa = sender
-        q = sender.Text                             'El byte a desglosar
+        Try
+            q = sender.Text                             'El byte a desglosar
+        Catch ex As Exception
+            Exit Sub
+        End Try
         Call TestBits(q, Papa)
 
     End Sub
@@ -740,7 +759,11 @@ Partial Public Class FrmSupervisor
         Dim q As Byte
 
         Papa = sender
-        q = sender.Text                             'El byte a desglosar
+        Try
+            q = sender.Text                             'El byte a desglosar
+        Catch ex As Exception
+            Exit Sub
+        End Try
         Call TestBits(q, Papa)
 
     End Sub

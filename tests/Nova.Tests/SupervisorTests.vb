@@ -164,6 +164,21 @@ Public Class SupervisorTests
     End Sub
 
     <Fact>
+    Public Sub CajaSinNumero_ClicYEnter_NoCambianNada()
+        Using e = UnidadConfigurada(), p = PrincipalTests.Conectado()
+            Abrir(p)
+            Pagina(p)
+            ' Box 39 stands empty on page 1.
+            p.Hacer(Sub() Programa.Apretar(Caja(39)))
+            p.Hacer(Sub()
+                        Caja(5).Text = ""
+                        Programa.Tecla(Caja(5), Keys.Enter)
+                        Assert.Equal(Valor(93), Programa.Forms.FrmPrincipal.Configuracion(93))
+                    End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Modos_TNSGYBtnTecla_ElEquipoCambiaDeModo()
         Using e As New Equipo(), p = PrincipalTests.Conectado()
             Abrir(p)
