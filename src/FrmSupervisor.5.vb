@@ -222,7 +222,10 @@ Partial Public Class FrmSupervisor
             Dim x As Short
             ' The text is converted to a whole number, and CInt rounds a decimal entry: "7.5"
             ' becomes 8.
-            x = CInt(Padre.text)
+            ' Text that is not a number, or is below zero, is left as typed and nothing is stored.
+            Dim d As Double
+            If Not Double.TryParse(Padre.text, d) OrElse Double.IsNaN(d) OrElse d < 0 Then Exit Sub
+            x = CInt(Math.Min(d, Short.MaxValue))
             ' Values above 255 are capped and the capped number is written back, so the box shows
             ' what was stored: typing 300 stores and displays 255.
             If x > 255 Then
