@@ -12,8 +12,8 @@ Partial Public Class FrmMapa
     Dim FormMapaCargadoMapa As Boolean = False
     Dim FormMapaCargadoConfiguracion As Boolean = False
     Dim HaySel As Boolean = False
-    Dim Traza As New CustomControl1()
-    Dim Marca As New CustomControl1()
+    Dim Traza As New Punto()
+    Dim Marca As New Punto()
     Dim Cuadricula As New Collection
     Dim Seleccion As New Collection
 

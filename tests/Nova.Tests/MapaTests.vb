@@ -156,7 +156,7 @@ Public Class MapaTests
             p.Hacer(Sub()
                         Dim f = Pantalla()
                         ' 2000 rpm is the fourth row; a petrol pulse of 2.2 + 2.0 ms is nearest the column of 4 ms.
-                        Dim traza = f.Controls.OfType(Of CustomControl1)().First()
+                        Dim traza = f.Controls.OfType(Of Punto)().First()
                         Dim centro = traza.Location + New Size(5, 5)
                         Dim cerca = Enumerable.Range(11, 190).OrderBy(Function(n)
                                                                           Dim c = Celda(n)

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class CustomControl1
+Partial Class Punto
     Inherits System.Windows.Forms.Control
 
     'Control overrides dispose to clean up the component list.

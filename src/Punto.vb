@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Round marker: an 11 by 11 control that draws a ring in PenColor.
 ''' </summary>
-Public Class CustomControl1
+Public Class Punto
     Dim MiColor As Color = Color.White      'Color por Default punto blanco
 
     Property PenColor() As Color                'Defini la Propiedad punto de color de borde del punto... no funciona con relleno
