@@ -683,23 +683,17 @@ Partial Public Class FrmSupervisor
     End Sub
 
     Private Sub MTB01_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MTB01.MouseDown
-        Dim q As Byte
         ' Remember which box was clicked, so the bit checkboxes write back to it.
         Papa = sender
-        ' The box text must be a decimal number from 0 to 255. Anything else makes the conversion
-        ' to Byte throw, and the click is then ignored.
-        Try
-            q = sender.Text                             'El byte a desglosar
-        Catch ex As Exception
-            Exit Sub
-        End Try
-        Call TestBits(q, Papa)
+        ' The box text must be a decimal number from 0 to 255. TestBits ignores the click
+        ' otherwise.
+        Call TestBits(sender.Text, Papa)                'El byte a desglosar
 
     End Sub
 
     Private Sub TestBits(ByVal Valor As Object, ByVal sender As Object)
         Dim q As Byte
-        ' Boxes 05 onward hand in their text. Text that is not a number from 0 to 255 makes the
+        ' Each box hands in its text. Text that is not a number from 0 to 255 makes the
         ' conversion to Byte throw, and the click is then ignored.
         Try
             q = Valor
@@ -724,14 +718,8 @@ Partial Public Class FrmSupervisor
     End Sub
 
     Private Sub MTB02_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MTB02.MouseDown
-        Dim q As Byte
         Papa = sender
-        Try
-            q = sender.Text                             'El byte a desglosar
-        Catch ex As Exception
-            Exit Sub
-        End Try
-        Call TestBits(q, Papa)
+        Call TestBits(sender.Text, Papa)                'El byte a desglosar
 
     End Sub
 
@@ -740,14 +728,8 @@ Partial Public Class FrmSupervisor
     End Sub
 
     Private Sub MTB03_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MTB03.MouseDown
-        Dim q As Byte
         Papa = sender
-        Try
-            q = sender.Text                             'El byte a desglosar
-        Catch ex As Exception
-            Exit Sub
-        End Try
-        Call TestBits(q, Papa)
+        Call TestBits(sender.Text, Papa)                'El byte a desglosar
 
     End Sub
 
@@ -756,15 +738,9 @@ Partial Public Class FrmSupervisor
     End Sub
 
     Private Sub MTB04_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MTB04.MouseDown
-        Dim q As Byte
 
         Papa = sender
-        Try
-            q = sender.Text                             'El byte a desglosar
-        Catch ex As Exception
-            Exit Sub
-        End Try
-        Call TestBits(q, Papa)
+        Call TestBits(sender.Text, Papa)                'El byte a desglosar
 
     End Sub
 
