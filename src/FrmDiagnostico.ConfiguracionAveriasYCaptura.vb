@@ -301,10 +301,11 @@ Partial Public Class FrmDiagnostico
                 Bfr(Indice) = .Reloj(Indice)
             Next
 
-            ' Gas time is built from clock bytes 1 to 16 and petrol time from bytes 17 to 31.
+            ' Gas time is built from clock bytes 1 to 16 and petrol time from bytes 17 to 31, low
+            ' byte first.
             Result = .Reloj(1)
             For Indice = 2 To 16
-                Result = Result + (.Reloj(Indice) * (256 * (Indice - 1)))
+                Result = Result + (.Reloj(Indice) * (256 ^ (Indice - 1)))
             Next
             ' The value is shown as Result \ 60, a colon and Result Mod 60 padded to two digits.
             ' For example, 125 shows as "2:05".
@@ -318,7 +319,7 @@ Partial Public Class FrmDiagnostico
 
             Result = .Reloj(17)
             For Indice = 18 To 31
-                Result = Result + (.Reloj(Indice) * (256 * (Indice - 16)))
+                Result = Result + (.Reloj(Indice) * (256 ^ (Indice - 17)))
             Next
             TBTiempoANafta.Text = Result Mod 60
             If (Result Mod 60 < 10) Then
@@ -405,7 +406,6 @@ Partial Public Class FrmDiagnostico
             Else
                 MostrarPresionInyectores()
             End If
-            .IsOk = True
             CargoConfiguracion = .IsOk
         End With
 
@@ -414,14 +414,14 @@ Partial Public Class FrmDiagnostico
     Private Sub LevantoConfiguracion()
 
         Dim TempByte As Byte
-        TempByte = 0
+        TempByte = FrmPrincipal.Configuracion(29) And &HBF
 
         If (CkBHabilitarDiagnostico.CheckState = CheckState.Checked) Then
-            ' The checkbox state is stored in bit 0x01.
-            TempByte = TempByte Or &H1
+            ' The checkbox state is stored in bit 0x40, the bit CargoConfiguracion reads.
+            TempByte = TempByte Or &H40
         End If
 
-        ' The whole byte 29 is replaced, so every other bit held in it is cleared.
+        ' Only bit 0x40 of byte 29 changes; the other bits held in it stay.
         FrmPrincipal.Configuracion(29) = TempByte
 
     End Sub

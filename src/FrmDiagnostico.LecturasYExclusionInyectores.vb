@@ -593,7 +593,7 @@ Partial Public Class FrmDiagnostico
                 'AHORA ACTUALIZO LOS VALORES DE TIEMPOS DE FUNCIONAMIENTO
                 valor_long = FrmPrincipal.Reloj(1)
                 For I = 2 To 15
-                    valor_long += FrmPrincipal.Reloj(I) * (256 * (I - 1))
+                    valor_long += FrmPrincipal.Reloj(I) * (256 ^ (I - 1))
                 Next
                 TBTiempoAGas.Text = (valor_long Mod 60)
                 If (valor_long Mod 60) < 10 Then
@@ -605,10 +605,10 @@ Partial Public Class FrmDiagnostico
 
                 'hago lo mismo para los tiempos de nafta
                 valor_long = FrmPrincipal.Reloj(17)
-                ' Petrol uses bytes 17 to 31 with weights 256*(I-16). Bytes 16 and 32 belong to
+                ' Petrol uses bytes 17 to 31 with weights 256^(I-17). Bytes 16 and 32 belong to
                 ' neither total.
                 For I = 18 To 31
-                    valor_long += FrmPrincipal.Reloj(I) * (256 * (I - 17))
+                    valor_long += FrmPrincipal.Reloj(I) * (256 ^ (I - 17))
                 Next
                 TBTiempoANafta.Text = (valor_long Mod 60)
                 If (valor_long Mod 60) < 10 Then

@@ -49,8 +49,8 @@ Public Class DiagnosticoTests
     Public Sub Abrir_MuestraAveriasNumeroDeSerieYTiempos()
         Dim memoria = Sub(m As Byte())
                           Averias(m)
-                          m(Cont + 1) = &HE8 : m(Cont + 2) = &H3      ' 1000 min in gas
-                          m(Cont + 17) = 200                           ' 200 min in petrol
+                          m(Cont + 1) = &H70 : m(Cont + 2) = &H11 : m(Cont + 3) = &H1   ' 70000 min in gas
+                          m(Cont + 17) = &HE8 : m(Cont + 18) = &H3                       ' 1000 min in petrol
                       End Sub
         Using e = Equipo.Con(0, memoria), p = PrincipalTests.Conectado()
             Abrir(p)
@@ -64,8 +64,16 @@ Public Class DiagnosticoTests
                                       "Falla en el sensor de Presión. MAP."}, Lineas(D.TBAverias))
                         Assert.True(D.BtnBorrar.Visible)
                         Assert.Equal("NH01701-25115001 (017)", D.TBNroDeSerie.Text)
-                        Assert.Equal("16:40", D.TBTiempoAGas.Text)
-                        Assert.Equal("3:20", D.TBTiempoANafta.Text)
+                        Assert.Equal("1166:40", D.TBTiempoAGas.Text)
+                        Assert.Equal("16:40", D.TBTiempoANafta.Text)
+                        ' A minute on: the screen asks the unit for its clocks again.
+                        D.TBTiempoAGas.Text = ""
+                        GetType(FrmDiagnostico).GetField("Timer_1_Min", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(D, 599)
+                    End Sub)
+            Esperar(p, Function(f) f.TBTiempoAGas.Text <> "", "los tiempos de nuevo")
+            p.Hacer(Sub()
+                        Assert.Equal("1166:40", D.TBTiempoAGas.Text)
+                        Assert.Equal("16:40", D.TBTiempoANafta.Text)
                     End Sub)
         End Using
     End Sub
