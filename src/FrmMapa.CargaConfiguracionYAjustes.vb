@@ -194,7 +194,7 @@ Partial Public Class FrmMapa
                 Case 1500 To 32767
                     MTBRalentiRpm.Text = "1500"
                 Case Else
-                    MTBRalentiRpm.Text = buffer16
+                    MTBRalentiRpm.Text = Format(buffer16, "0000")
             End Select
 
             buffer = .Configuracion(33)
@@ -271,7 +271,7 @@ Partial Public Class FrmMapa
             Select Case buffer16  ' Alta Rpm Fin
                 Case Is <= 2499
                     MTBAltaRpmFin.Text = "4500"
-                Case Is >= 6000
+                Case Is >= 7000
                     MTBAltaRpmFin.Text = "7000"
                 Case Else
                     MTBAltaRpmFin.Text = buffer16
@@ -443,7 +443,7 @@ Partial Public Class FrmMapa
                 Dim buffer8 As Byte
                 Select Case buffer
                     Case Is <= 499
-                        MTBRalentiRpm.Text = "500"
+                        MTBRalentiRpm.Text = "0500"
                         FrmPrincipal.Configuracion(31) = 1
                         FrmPrincipal.Configuracion(32) = 244
                     Case Is >= 1500
@@ -478,7 +478,7 @@ Partial Public Class FrmMapa
                 Dim buffer8 As Byte
                 Select Case buffer
                     Case Is <= 499
-                        MTBRalentiRpm.Text = "500"
+                        MTBRalentiRpm.Text = "0500"
                         FrmPrincipal.Configuracion(31) = 1
                         FrmPrincipal.Configuracion(32) = 244
                     Case Is >= 1500

@@ -27,18 +27,20 @@ Public Class MapaTests
     End Function
 
     ''' <summary>A configuration with the MAP sensor and direct pressure readings, two lambdas shown on the 1 V
-    ''' scale, idle on profile only, high load from 3500 to 5000 rpm, and no faults.</summary>
+    ''' scale, idle on profile only (its rpm 800), high load from 3500 to 6500 rpm, and no faults.</summary>
     Private Shared Function Config(i As Integer) As Byte
         Select Case i
             Case 16 : Return 1
             Case 23 : Return 1
             Case 25 : Return 3
             Case 30 : Return 1
+            Case 31 : Return 3
+            Case 32 : Return 32
             Case 35 : Return 2
             Case 36 : Return 13
             Case 37 : Return 172
-            Case 38 : Return 19
-            Case 39 : Return 136
+            Case 38 : Return 25
+            Case 39 : Return 100
             Case 61 : Return 2
             Case Else : Return 0
         End Select
@@ -133,8 +135,9 @@ Public Class MapaTests
                         Assert.False(f.CkBOpcionesVerPresion.Checked)
                         Assert.Equal(0, f.CBRalenti.SelectedIndex)
                         Assert.Equal(1, f.CBAlta.SelectedIndex)
+                        Assert.Equal("0800", f.MTBRalentiRpm.Text)
                         Assert.Equal("3500", f.MTBAltaRpmInicio.Text)
-                        Assert.Equal("5000", f.MTBAltaRpmFin.Text)
+                        Assert.Equal("6500", f.MTBAltaRpmFin.Text)
                     End Sub)
             ' The map goes back whole, its first ten places holding a copy of the grid's first column.
             LeoElEquipo(p)
@@ -344,17 +347,22 @@ Public Class MapaTests
     End Sub
 
     <Fact>
-    Public Sub AltaRpmFin_PorDebajoDe4500_GuardaLos4500QueMuestra()
+    Public Sub RpmBajoElMinimo_GuardanElMinimoQueMuestran()
         Using e As New Equipo(800, Memoria(AddressOf Config, Function(i) 150)), p = PrincipalTests.Conectado()
             Abrir(p)
             p.Hacer(Sub()
                         Pantalla().MTBAltaRpmFin.Text = "3000"
                         Assert.Equal("4500", Pantalla().MTBAltaRpmFin.Text)
+                        ' Idle rpm 400, then Return, which fills a mask left short with zeros.
+                        Pantalla().MTBRalentiRpm.Text = "0400"
+                        Programa.Tecla(Pantalla().MTBRalentiRpm, Keys.Return)
+                        Assert.Equal("0500", Pantalla().MTBRalentiRpm.Text)
                     End Sub)
             LeoElEquipo(p)
             p.Hacer(Sub()
                         Dim c = Programa.Forms.FrmPrincipal.Configuracion
                         Assert.Equal(4500, c(38) * 256 + c(39))
+                        Assert.Equal(500, c(31) * 256 + c(32))
                     End Sub)
         End Using
     End Sub
